@@ -210,7 +210,7 @@ Public Class MainForm
 
             ' The designer sets the town box to upper case, so lowercase typing still matches
             ' these codes.
-            Select Case StateTextBox.Text
+            Select Case StateTextBox.Text.Trim
                 Case "KLA"
                     ' KLA is taxed at 10%, so a 200.00 subtotal gives 20.00 tax. EBB and MBR are
                     ' taxed at 5%, which gives 10.00.

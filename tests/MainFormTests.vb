@@ -82,6 +82,7 @@ Public Class MainFormTests
     <InlineData("MBR", True, "10.00")>
     <InlineData("ZZZ", True, "0.00")>
     <InlineData("KLA", False, "0.00")>
+    <InlineData(" KLA ", True, "20.00")>
     Public Sub SalesTaxByTownForRetailOnly(town As String, retail As Boolean, tax As String)
         Fill("123456789", "Ann Lee", town, "P-1", "Widget", "100", "2")
         Check("RetailCheckBox", retail)
